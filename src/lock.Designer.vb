@@ -23,14 +23,14 @@ Partial Class lock
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.uxPass = New System.Windows.Forms.TextBox()
-        Me.uxLocked = New System.Windows.Forms.Button()
+        Me.uxLock = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.uxChck = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.uxMess = New System.Windows.Forms.Label()
         Me.uxkey = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.uxGot = New System.Windows.Forms.Button()
+        Me.uxUnlock = New System.Windows.Forms.Button()
         Me.uxComEnc = New System.Windows.Forms.TextBox()
         Me.uxFinal = New System.Windows.Forms.GroupBox()
         Me.uxCompleteEnc = New System.Windows.Forms.Label()
@@ -49,14 +49,14 @@ Partial Class lock
         Me.uxPass.Size = New System.Drawing.Size(162, 20)
         Me.uxPass.TabIndex = 8
         '
-        'uxLocked
+        'uxLock
         '
-        Me.uxLocked.Location = New System.Drawing.Point(64, 278)
-        Me.uxLocked.Name = "uxLocked"
-        Me.uxLocked.Size = New System.Drawing.Size(176, 45)
-        Me.uxLocked.TabIndex = 7
-        Me.uxLocked.Text = "LOCK"
-        Me.uxLocked.UseVisualStyleBackColor = True
+        Me.uxLock.Location = New System.Drawing.Point(64, 278)
+        Me.uxLock.Name = "uxLock"
+        Me.uxLock.Size = New System.Drawing.Size(176, 45)
+        Me.uxLock.TabIndex = 7
+        Me.uxLock.Text = "LOCK"
+        Me.uxLock.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -115,14 +115,14 @@ Partial Class lock
         Me.PictureBox1.TabIndex = 16
         Me.PictureBox1.TabStop = False
         '
-        'uxGot
+        'uxUnlock
         '
-        Me.uxGot.Location = New System.Drawing.Point(435, 362)
-        Me.uxGot.Name = "uxGot"
-        Me.uxGot.Size = New System.Drawing.Size(238, 65)
-        Me.uxGot.TabIndex = 21
-        Me.uxGot.Text = "UNLOCK"
-        Me.uxGot.UseVisualStyleBackColor = True
+        Me.uxUnlock.Location = New System.Drawing.Point(435, 362)
+        Me.uxUnlock.Name = "uxUnlock"
+        Me.uxUnlock.Size = New System.Drawing.Size(238, 65)
+        Me.uxUnlock.TabIndex = 21
+        Me.uxUnlock.Text = "UNLOCK"
+        Me.uxUnlock.UseVisualStyleBackColor = True
         '
         'uxComEnc
         '
@@ -178,10 +178,10 @@ Partial Class lock
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(699, 437)
         Me.Controls.Add(Me.uxBackButton)
-        Me.Controls.Add(Me.uxGot)
+        Me.Controls.Add(Me.uxUnlock)
         Me.Controls.Add(Me.uxComEnc)
         Me.Controls.Add(Me.uxPass)
-        Me.Controls.Add(Me.uxLocked)
+        Me.Controls.Add(Me.uxLock)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.uxFinal)
         Me.Controls.Add(Me.uxChck)
@@ -198,14 +198,14 @@ Partial Class lock
 
     End Sub
     Private WithEvents uxPass As System.Windows.Forms.TextBox
-    Private WithEvents uxLocked As System.Windows.Forms.Button
+    Private WithEvents uxLock As System.Windows.Forms.Button
     Private WithEvents Label1 As System.Windows.Forms.Label
     Private WithEvents uxChck As System.Windows.Forms.Label
     Private WithEvents Label4 As System.Windows.Forms.Label
     Private WithEvents uxMess As System.Windows.Forms.Label
     Private WithEvents uxkey As System.Windows.Forms.Label
     Private WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Private WithEvents uxGot As System.Windows.Forms.Button
+    Private WithEvents uxUnlock As System.Windows.Forms.Button
     Private WithEvents uxComEnc As System.Windows.Forms.TextBox
     Private WithEvents uxFinal As System.Windows.Forms.GroupBox
     Private WithEvents uxCompleteEnc As System.Windows.Forms.Label

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class lock
 
-    Private Sub uxLocked_Click(sender As Object, e As EventArgs) Handles uxLocked.Click
+    Private Sub uxLock_Click(sender As Object, e As EventArgs) Handles uxLock.Click
         If NoKey() Then Return
         Using cipher = KeyedAes(), encryptor = cipher.CreateEncryptor()
             Dim message = Encoding.UTF8.GetBytes(uxComEnc.Text)
@@ -11,7 +11,7 @@ Public Class lock
         End Using
     End Sub
 
-    Private Sub uxGot_Click(sender As Object, e As EventArgs) Handles uxGot.Click
+    Private Sub uxUnlock_Click(sender As Object, e As EventArgs) Handles uxUnlock.Click
         If NoKey() Then Return
         Try
             Using cipher = KeyedAes(), decryptor = cipher.CreateDecryptor()

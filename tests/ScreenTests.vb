@@ -42,7 +42,7 @@ Public Class ScreenTests
     Private Function LockWith(message As String, key As String) As String
         Box("uxComEnc").Text = message
         Box("uxPass").Text = key
-        Click(screen, "uxLocked")
+        Click(screen, "uxLock")
         Return Box("uxComEnc").Text
     End Function
 
@@ -60,7 +60,7 @@ Public Class ScreenTests
         Assert.NotEqual(locked, LockWith(message, "other"))
         Box("uxComEnc").Text = locked
         Box("uxPass").Text = "sésame"
-        Click(screen, "uxGot")
+        Click(screen, "uxUnlock")
         Assert.Equal(message, Box("uxComEnc").Text)
         Assert.Equal(0, boxes)
     End Sub
@@ -71,7 +71,7 @@ Public Class ScreenTests
         For Each given In {locked, "never locked"}
             Box("uxComEnc").Text = given
             Box("uxPass").Text = "wrong"
-            Click(screen, "uxGot")
+            Click(screen, "uxUnlock")
             Assert.Equal(given, Box("uxComEnc").Text)
         Next
         Assert.Equal(2, boxes)
@@ -80,7 +80,7 @@ Public Class ScreenTests
     <Fact>
     Public Sub AnEmptyKeyIsRefused()
         Assert.Equal("plain", LockWith("plain", ""))
-        Click(screen, "uxGot")
+        Click(screen, "uxUnlock")
         Assert.Equal("plain", Box("uxComEnc").Text)
         Assert.Equal(2, boxes)
     End Sub
