@@ -31,7 +31,7 @@ Partial Class lock
         Me.uxkey = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.uxUnlock = New System.Windows.Forms.Button()
-        Me.uxComEnc = New System.Windows.Forms.TextBox()
+        Me.uxMessage = New System.Windows.Forms.TextBox()
         Me.uxFinal = New System.Windows.Forms.GroupBox()
         Me.uxCompleteEnc = New System.Windows.Forms.Label()
         Me.uxCopy = New System.Windows.Forms.Button()
@@ -124,14 +124,14 @@ Partial Class lock
         Me.uxUnlock.Text = "UNLOCK"
         Me.uxUnlock.UseVisualStyleBackColor = True
         '
-        'uxComEnc
+        'uxMessage
         '
-        Me.uxComEnc.BackColor = System.Drawing.Color.White
-        Me.uxComEnc.Location = New System.Drawing.Point(336, 48)
-        Me.uxComEnc.Multiline = True
-        Me.uxComEnc.Name = "uxComEnc"
-        Me.uxComEnc.Size = New System.Drawing.Size(319, 195)
-        Me.uxComEnc.TabIndex = 20
+        Me.uxMessage.BackColor = System.Drawing.Color.White
+        Me.uxMessage.Location = New System.Drawing.Point(336, 48)
+        Me.uxMessage.Multiline = True
+        Me.uxMessage.Name = "uxMessage"
+        Me.uxMessage.Size = New System.Drawing.Size(319, 195)
+        Me.uxMessage.TabIndex = 20
         '
         'uxFinal
         '
@@ -179,7 +179,7 @@ Partial Class lock
         Me.ClientSize = New System.Drawing.Size(699, 437)
         Me.Controls.Add(Me.uxBackButton)
         Me.Controls.Add(Me.uxUnlock)
-        Me.Controls.Add(Me.uxComEnc)
+        Me.Controls.Add(Me.uxMessage)
         Me.Controls.Add(Me.uxPass)
         Me.Controls.Add(Me.uxLock)
         Me.Controls.Add(Me.Label1)
@@ -206,7 +206,7 @@ Partial Class lock
     Private WithEvents uxkey As System.Windows.Forms.Label
     Private WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Private WithEvents uxUnlock As System.Windows.Forms.Button
-    Private WithEvents uxComEnc As System.Windows.Forms.TextBox
+    Private WithEvents uxMessage As System.Windows.Forms.TextBox
     Private WithEvents uxFinal As System.Windows.Forms.GroupBox
     Private WithEvents uxCompleteEnc As System.Windows.Forms.Label
     Private WithEvents uxCopy As System.Windows.Forms.Button

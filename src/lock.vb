@@ -6,8 +6,8 @@ Public Class lock
     Private Sub uxLock_Click(sender As Object, e As EventArgs) Handles uxLock.Click
         If NoKey() Then Return
         Using cipher = KeyedAes(), encryptor = cipher.CreateEncryptor()
-            Dim message = Encoding.UTF8.GetBytes(uxComEnc.Text)
-            uxComEnc.Text = Convert.ToBase64String(encryptor.TransformFinalBlock(message, 0, message.Length))
+            Dim message = Encoding.UTF8.GetBytes(uxMessage.Text)
+            uxMessage.Text = Convert.ToBase64String(encryptor.TransformFinalBlock(message, 0, message.Length))
         End Using
     End Sub
 
@@ -15,9 +15,9 @@ Public Class lock
         If NoKey() Then Return
         Try
             Using cipher = KeyedAes(), decryptor = cipher.CreateDecryptor()
-                Dim locked = Convert.FromBase64String(uxComEnc.Text)
+                Dim locked = Convert.FromBase64String(uxMessage.Text)
                 ' Strict UTF-8 also refuses the rare wrong key whose padding happens to look right.
-                uxComEnc.Text = New UTF8Encoding(False, True).GetString(decryptor.TransformFinalBlock(locked, 0, locked.Length))
+                uxMessage.Text = New UTF8Encoding(False, True).GetString(decryptor.TransformFinalBlock(locked, 0, locked.Length))
             End Using
         Catch ex As Exception
             MessageBox.Show("This key does not unlock this message, or the message was never locked.")
@@ -29,7 +29,7 @@ Public Class lock
     End Sub
 
     Private Sub uxCopy_Click(sender As Object, e As EventArgs) Handles uxCopy.Click
-        If uxComEnc.Text <> "" Then Clipboard.SetText(uxComEnc.Text)
+        If uxMessage.Text <> "" Then Clipboard.SetText(uxMessage.Text)
     End Sub
 
     Private Function NoKey() As Boolean

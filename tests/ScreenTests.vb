@@ -40,10 +40,10 @@ Public Class ScreenTests
     End Sub
 
     Private Function LockWith(message As String, key As String) As String
-        Box("uxComEnc").Text = message
+        Box("uxMessage").Text = message
         Box("uxPass").Text = key
         Click(screen, "uxLock")
-        Return Box("uxComEnc").Text
+        Return Box("uxMessage").Text
     End Function
 
     <Fact>
@@ -58,10 +58,10 @@ Public Class ScreenTests
         Assert.NotEqual(message, locked)
         Assert.Equal(locked, LockWith(message, "sésame"))
         Assert.NotEqual(locked, LockWith(message, "other"))
-        Box("uxComEnc").Text = locked
+        Box("uxMessage").Text = locked
         Box("uxPass").Text = "sésame"
         Click(screen, "uxUnlock")
-        Assert.Equal(message, Box("uxComEnc").Text)
+        Assert.Equal(message, Box("uxMessage").Text)
         Assert.Equal(0, boxes)
     End Sub
 
@@ -69,10 +69,10 @@ Public Class ScreenTests
     Public Sub UnlockRefusesAWrongKeyAndTextNeverLocked()
         Dim locked = LockWith("secret plans", "right")
         For Each given In {locked, "never locked"}
-            Box("uxComEnc").Text = given
+            Box("uxMessage").Text = given
             Box("uxPass").Text = "wrong"
             Click(screen, "uxUnlock")
-            Assert.Equal(given, Box("uxComEnc").Text)
+            Assert.Equal(given, Box("uxMessage").Text)
         Next
         Assert.Equal(2, boxes)
     End Sub
@@ -81,7 +81,7 @@ Public Class ScreenTests
     Public Sub AnEmptyKeyIsRefused()
         Assert.Equal("plain", LockWith("plain", ""))
         Click(screen, "uxUnlock")
-        Assert.Equal("plain", Box("uxComEnc").Text)
+        Assert.Equal("plain", Box("uxMessage").Text)
         Assert.Equal(2, boxes)
     End Sub
 
@@ -97,7 +97,7 @@ Public Class ScreenTests
         Dim locked = LockWith("to copy", "key")
         Click(screen, "uxCopy")
         Assert.Equal(locked, Clipboard.GetText())
-        Box("uxComEnc").Text = ""
+        Box("uxMessage").Text = ""
         Click(screen, "uxCopy")
         Assert.Equal(locked, Clipboard.GetText())
     End Sub
