@@ -25,10 +25,10 @@ Partial Class lock
         Me.uxPass = New System.Windows.Forms.TextBox()
         Me.uxLock = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.uxChck = New System.Windows.Forms.Label()
+        Me.uxKeyLabel = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.uxMess = New System.Windows.Forms.Label()
-        Me.uxkey = New System.Windows.Forms.Label()
+        Me.uxPasswordLabel = New System.Windows.Forms.Label()
+        Me.uxInstructions = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.uxUnlock = New System.Windows.Forms.Button()
         Me.uxMessage = New System.Windows.Forms.TextBox()
@@ -68,14 +68,14 @@ Partial Class lock
         Me.Label1.TabIndex = 14
         Me.Label1.Text = "="
         '
-        'uxChck
+        'uxKeyLabel
         '
-        Me.uxChck.AutoSize = True
-        Me.uxChck.Location = New System.Drawing.Point(333, 281)
-        Me.uxChck.Name = "uxChck"
-        Me.uxChck.Size = New System.Drawing.Size(107, 13)
-        Me.uxChck.TabIndex = 15
-        Me.uxChck.Text = "Key to lock message:"
+        Me.uxKeyLabel.AutoSize = True
+        Me.uxKeyLabel.Location = New System.Drawing.Point(333, 281)
+        Me.uxKeyLabel.Name = "uxKeyLabel"
+        Me.uxKeyLabel.Size = New System.Drawing.Size(107, 13)
+        Me.uxKeyLabel.TabIndex = 15
+        Me.uxKeyLabel.Text = "Key to lock message:"
         '
         'Label4
         '
@@ -86,23 +86,23 @@ Partial Class lock
         Me.Label4.TabIndex = 13
         Me.Label4.Text = "Key"
         '
-        'uxMess
+        'uxPasswordLabel
         '
-        Me.uxMess.AutoSize = True
-        Me.uxMess.Location = New System.Drawing.Point(192, 281)
-        Me.uxMess.Name = "uxMess"
-        Me.uxMess.Size = New System.Drawing.Size(57, 13)
-        Me.uxMess.TabIndex = 10
-        Me.uxMess.Text = "Password"
+        Me.uxPasswordLabel.AutoSize = True
+        Me.uxPasswordLabel.Location = New System.Drawing.Point(192, 281)
+        Me.uxPasswordLabel.Name = "uxPasswordLabel"
+        Me.uxPasswordLabel.Size = New System.Drawing.Size(57, 13)
+        Me.uxPasswordLabel.TabIndex = 10
+        Me.uxPasswordLabel.Text = "Password"
         '
-        'uxkey
+        'uxInstructions
         '
-        Me.uxkey.AutoSize = True
-        Me.uxkey.Location = New System.Drawing.Point(12, 277)
-        Me.uxkey.Name = "uxkey"
-        Me.uxkey.Size = New System.Drawing.Size(181, 78)
-        Me.uxkey.TabIndex = 11
-        Me.uxkey.Text = "To send your message, select Encode from the Choose option on the Main screen. Th" & _
+        Me.uxInstructions.AutoSize = True
+        Me.uxInstructions.Location = New System.Drawing.Point(12, 277)
+        Me.uxInstructions.Name = "uxInstructions"
+        Me.uxInstructions.Size = New System.Drawing.Size(181, 78)
+        Me.uxInstructions.TabIndex = 11
+        Me.uxInstructions.Text = "To send your message, select Encode from the Choose option on the Main screen. Th" & _
     "en, enter or paste your message into this textbox. Type or paste the secret key " & _
     "in the box on the right and and click the encode button."
         '
@@ -184,10 +184,10 @@ Partial Class lock
         Me.Controls.Add(Me.uxLock)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.uxFinal)
-        Me.Controls.Add(Me.uxChck)
+        Me.Controls.Add(Me.uxKeyLabel)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.uxMess)
-        Me.Controls.Add(Me.uxkey)
+        Me.Controls.Add(Me.uxPasswordLabel)
+        Me.Controls.Add(Me.uxInstructions)
         Me.Name = "lock"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "lock"
@@ -200,10 +200,10 @@ Partial Class lock
     Private WithEvents uxPass As System.Windows.Forms.TextBox
     Private WithEvents uxLock As System.Windows.Forms.Button
     Private WithEvents Label1 As System.Windows.Forms.Label
-    Private WithEvents uxChck As System.Windows.Forms.Label
+    Private WithEvents uxKeyLabel As System.Windows.Forms.Label
     Private WithEvents Label4 As System.Windows.Forms.Label
-    Private WithEvents uxMess As System.Windows.Forms.Label
-    Private WithEvents uxkey As System.Windows.Forms.Label
+    Private WithEvents uxPasswordLabel As System.Windows.Forms.Label
+    Private WithEvents uxInstructions As System.Windows.Forms.Label
     Private WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Private WithEvents uxUnlock As System.Windows.Forms.Button
     Private WithEvents uxMessage As System.Windows.Forms.TextBox
