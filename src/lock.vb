@@ -19,7 +19,7 @@ Public Class lock
                 ' Strict UTF-8 also refuses the rare wrong key whose padding happens to look right.
                 uxMessage.Text = New UTF8Encoding(False, True).GetString(decryptor.TransformFinalBlock(locked, 0, locked.Length))
             End Using
-        Catch ex As Exception
+        Catch
             MessageBox.Show("This key does not unlock this message, or the message was never locked.")
         End Try
     End Sub
